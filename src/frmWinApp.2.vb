@@ -1,0 +1,164 @@
+Imports System.IO.Ports
+
+Partial Public Class frmWinApp
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Preselects COM4 when it is listed. Otherwise indexCom4 stays 0 and the first listed port is
+    ''' chosen.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim ComPortNames As String()
+        Dim Counter As Integer
+        Dim indexCom4 As Integer
+
+        ComPortNames = SerialPort.GetPortNames()
+
+        For Counter = 0 To UBound(ComPortNames)
+            cmbCOMPorts.Items.Add(ComPortNames(Counter))
+            If ComPortNames(Counter) = "COM4" Then
+                indexCom4 = Counter
+            End If
+        Next
+        cmbCOMPorts.SelectedIndex = indexCom4
+
+        cmbResolution.SelectedIndex = 0
+        cmbResolution2.SelectedIndex = 0
+
+        ' Set last so that btnSendCommand_Click_1 sends nothing while the controls above are still
+        ' being set up.
+        InitComplete = True
+        CommError = False
+
+    End Sub
+
+    Private Sub ConnectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnect.Click
+        Dim SerialPort1 As SerialPort
+        If mnuConnect.Text = "Connect" Then
+            ' With Resume Next in force, failures are found only by the Err.Number checks below,
+            ' not by exceptions.
+            On Error Resume Next
+            ' SerialPort is a class, so this is the same object as Comillo, and the settings below
+            ' apply to Comillo.
+            SerialPort1 = Comillo
+            With SerialPort1
+                .DataBits = 8
+                .Parity = Parity.None
+                .StopBits = StopBits.One
+                .BaudRate = 9600
+                .PortName = cmbCOMPorts.SelectedItem
+            End With
+            ' Any nonzero error counts as true. For example, setting PortName to Nothing when no
+            ' port is selected raises one.
+            If Err.Number Then
+                MsgBox("Please Select COM Port from Drop Down List" & vbCrLf & Err.Description)
+                Err.Clear()
+            Else
+
+                Comillo.Open()
+
+                txtByte0.Text = 0
+
+                ' Byte 1 of the first command follows the focused tab: 1 for internal, 2 for
+                ' external, 0 for neither.
+                If tabInternalMStep.Focused = True Then
+                    txtByte1.Text = Int2Hex(1)
+                ElseIf tabExternalMStep.Focused = True Then
+                    txtByte1.Text = Int2Hex(2)
+                Else
+                    txtByte1.Text = Int2Hex(0)
+                End If
+
+                txtByte2.Text = 0
+                txtByte3.Text = 0
+                txtByte4.Text = 0
+
+                btnSendCommand_Click_1(sender, e)
+
+                ' Resume Next carries on past a failed Open(), so a failure to open is reported
+                ' here.
+                If Err.Number Then
+                    MsgBox("Com" & Comillo.PortName & " is not available." & vbCrLf & Err.Description)
+                    Err.Clear()
+                Else
+                    mnuConnect.Text = "Disconnect"
+                End If
+            End If
+
+            ' This only drops the local reference. Comillo stays open.
+            SerialPort1 = Nothing
+        Else
+            Comillo.Close()
+            mnuConnect.Text = "Connect"
+        End If
+
+
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        ' End stops the process at once, so the port is closed here first.
+        If Comillo.IsOpen Then
+            Comillo.Close()
+        End If
+        End
+    End Sub
+
+    Private Sub btnSendCommand_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendCommand.Click
+
+
+        If InitComplete = False Then
+            Exit Sub
+        End If
+
+        ' Each box is read as hex, so "1A" gives 26. Text above FF fails in Convert.ToByte before
+        ' any handler in this sub is active.
+        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString(), 16))
+        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString(), 16))
+        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString(), 16))
+        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text.ToString(), 16))
+        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text.ToString(), 16))
+
+        ' Two handlers tell a failed write (no open port) apart from a failed read (no
+        ' acknowledgement).
+        On Error GoTo nocom
+        Comillo.Write(newMsg, 0, 5)
+        On Error GoTo noreception
+        ' The board answers each five-byte command with three bytes.
+        Comillo.Read(buffer, 0, 3)
+        stsComAck.Text = ""
+
+        For i As Integer = 0 To 2
+            ' Bytes are shown unpadded, so 1, 2, 255 display as "1 - 2 - FF - ".
+            stsComAck.Text = stsComAck.Text & buffer(i).ToString("X") & " - "
+        Next
+
+        Exit Sub
+
+nocom:
+        MsgBox("No COM Port Open.", , "Connect Error")
+        CommError = True
+        Exit Sub
+
+noreception:
+        stsComAck.Text = "No Reception From Previous Message"
+
+    End Sub
+
+    Private Sub pnlSecretDoor_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlSecretDoor.MouseClick
+        If fraDebug.Visible = True Then
+            fraDebug.Visible = False
+        Else
+            fraDebug.Visible = True
+        End If
+    End Sub
+
+    Public Function Int2Hex(ByVal Integrus As Integer) As String
+        ' Uppercase hex with no padding: 10 gives "A" and 255 gives "FF".
+        Return Integrus.ToString("X")
+    End Function
+
+    Private Sub cmnMoveSteps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class
