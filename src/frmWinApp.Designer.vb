@@ -204,7 +204,6 @@ Partial Class frmWinApp
         'Comillo
         '
         Me.Comillo.ReadTimeout = 100
-        Me.Comillo.ReceivedBytesThreshold = 3
         '
         'SplitContainer1
         '
@@ -983,6 +982,8 @@ Partial Class frmWinApp
         Me.numNumberSteps.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
         Me.numNumberSteps.TabIndex = STEPPER_CONFIG
         Me.numNumberSteps.Value = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.numPPS.Maximum = 32000
+        Me.numPPS.Minimum = 61
         '
         'numDesiredSpeed
         '
@@ -998,8 +999,6 @@ Partial Class frmWinApp
         '
         Me.numPPS.LargeChange = 100
         Me.numPPS.Location = New System.Drawing.Point(16, CONFIG_STEPS)
-        Me.numPPS.Maximum = 32000
-        Me.numPPS.Minimum = 61
         Me.numPPS.Name = "numPPS"
         Me.numPPS.Size = New System.Drawing.Size(442, 45)
         Me.numPPS.TabIndex = 3
@@ -1222,6 +1221,8 @@ Partial Class frmWinApp
         Me.numNumberSteps2.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
         Me.numNumberSteps2.TabIndex = STEPPER_CONFIG
         Me.numNumberSteps2.Value = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.numPPS2.Maximum = 32000
+        Me.numPPS2.Minimum = 61
         '
         'numDesiredSpeed2
         '
@@ -1237,8 +1238,6 @@ Partial Class frmWinApp
         '
         Me.numPPS2.LargeChange = 100
         Me.numPPS2.Location = New System.Drawing.Point(16, CONFIG_STEPS)
-        Me.numPPS2.Maximum = 32000
-        Me.numPPS2.Minimum = 61
         Me.numPPS2.Name = "numPPS2"
         Me.numPPS2.Size = New System.Drawing.Size(442, 45)
         Me.numPPS2.TabIndex = 3
