@@ -325,7 +325,7 @@ Partial Public Class frmWinApp
             txtByte0.Text = MS_STEPPER_STOP.ToString("X")
             btnUpdateSpeed2.Enabled = False
         End If
-        numPPS.Value = Convert.ToInt32(numDesiredSpeed.Value)
+        numPPS2.Value = Convert.ToInt32(numDesiredSpeed2.Value)
         txtByte1.Text = Int2Hex((numPPS2.Value And &HFF00) / 256)
         txtByte2.Text = Int2Hex(numPPS2.Value And &HFF)
         txtByte3.Text = Int2Hex((CType(numAccelRate2.Text, Int64) And &HFF00) / 256)
@@ -358,7 +358,7 @@ Partial Public Class frmWinApp
         txtByte4.Text = Int2Hex(Convert.ToInt64(numStepsToStop2.Value) And &HFF)
         Call btnSendCommand_Click_1(sender, e)
 
-        numPPS.Value = Convert.ToInt32(numDesiredSpeed.Value)
+        numPPS2.Value = Convert.ToInt32(numDesiredSpeed2.Value)
         txtByte0.Text = MS_MOVE_STEPS.ToString("X")
         txtByte1.Text = Int2Hex((numPPS2.Value And &HFF00) / 256)
         txtByte2.Text = Int2Hex(numPPS2.Value And &HFF)
