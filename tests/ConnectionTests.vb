@@ -13,6 +13,17 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
+    Sub NothingIsSentBeforeLoadHasFinished()
+        Using early As New frmWinApp()
+            early.Comillo.PortName = Environment.GetEnvironmentVariable("BOARD_PORT")
+            early.Comillo.Open()
+            early.chkMode1.Checked = True
+            early.sldPWM1.Value = 10
+        End Using
+        Assert.Empty(Sent())
+    End Sub
+
+    <Fact>
     Sub ConnectSendsDeviceConfigAndDisconnectCloses()
         Connect()
         Assert.Equal({"00 00 00 00 00"}, Sent())
