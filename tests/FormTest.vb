@@ -7,9 +7,10 @@ Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected ReadOnly App As New frmWinApp()
-    Private logged As Integer = Sent().Length
+    Private logged As Integer
 
     Protected Sub New()
+        Sent()
         App.Show()
         Application.DoEvents()
     End Sub
