@@ -5,7 +5,7 @@ Partial Public Class frmWinApp
 
     ''' <summary>
     ''' Preselects COM4 when it is listed. Otherwise indexCom4 stays 0 and the first listed port is
-    ''' chosen.
+    ''' chosen. With no port listed, none is selected.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -21,7 +21,9 @@ Partial Public Class frmWinApp
                 indexCom4 = Counter
             End If
         Next
-        cmbCOMPorts.SelectedIndex = indexCom4
+        If cmbCOMPorts.Items.Count > 0 Then
+            cmbCOMPorts.SelectedIndex = indexCom4
+        End If
 
         cmbResolution.SelectedIndex = 0
         cmbResolution2.SelectedIndex = 0
@@ -60,11 +62,11 @@ Partial Public Class frmWinApp
 
                 txtByte0.Text = 0
 
-                ' Byte 1 of the first command follows the focused tab: 1 for internal, 2 for
+                ' Byte 1 of the first command follows the selected tab: 1 for internal, 2 for
                 ' external, 0 for neither.
-                If tabInternalMStep.Focused = True Then
+                If tabDRV8834.SelectedTab Is tabInternalMStep Then
                     txtByte1.Text = Int2Hex(1)
-                ElseIf tabExternalMStep.Focused = True Then
+                ElseIf tabDRV8834.SelectedTab Is tabExternalMStep Then
                     txtByte1.Text = Int2Hex(2)
                 Else
                     txtByte1.Text = Int2Hex(0)
@@ -76,9 +78,9 @@ Partial Public Class frmWinApp
 
                 btnSendCommand_Click_1(sender, e)
 
-                ' Resume Next carries on past a failed Open(), so a failure to open is reported
-                ' here.
-                If Err.Number Then
+                ' Resume Next carries on past a failed Open(), and the send routine's handlers clear
+                ' Err, so a failure to open is found here by the port still being closed.
+                If Not Comillo.IsOpen Then
                     MsgBox("Com" & Comillo.PortName & " is not available." & vbCrLf & Err.Description)
                     Err.Clear()
                 Else
@@ -111,8 +113,9 @@ Partial Public Class frmWinApp
             Exit Sub
         End If
 
-        ' Each box is read as hex, so "1A" gives 26. Text above FF fails in Convert.ToByte before
-        ' any handler in this sub is active.
+        ' Each box is read as hex, so "1A" gives 26. Text that is empty, not hex or above FF goes
+        ' to badbyte.
+        On Error GoTo badbyte
         newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString(), 16))
         newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString(), 16))
         newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString(), 16))
@@ -124,8 +127,12 @@ Partial Public Class frmWinApp
         On Error GoTo nocom
         Comillo.Write(newMsg, 0, 5)
         On Error GoTo noreception
-        ' The board answers each five-byte command with three bytes.
-        Comillo.Read(buffer, 0, 3)
+        ' The board answers each five-byte command with three bytes, which may come in more than
+        ' one read.
+        Dim count As Integer = 0
+        Do While count < 3
+            count += Comillo.Read(buffer, count, 3 - count)
+        Loop
         stsComAck.Text = ""
 
         For i As Integer = 0 To 2
@@ -133,6 +140,10 @@ Partial Public Class frmWinApp
             stsComAck.Text = stsComAck.Text & buffer(i).ToString("X") & " - "
         Next
 
+        Exit Sub
+
+badbyte:
+        MsgBox("Each byte must be hex from 0 to FF.", , "Send Error")
         Exit Sub
 
 nocom:

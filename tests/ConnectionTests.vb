@@ -34,9 +34,24 @@ Public Class ConnectionTests
         Assert.False(App.Comillo.IsOpen)
         Assert.Equal("Connect", App.mnuConnect.Text)
 
+        App.tabDRV8834.SelectedTab = App.tabInternalMStep
         Connect()
-        Assert.Equal({"00 00 00 00 00"}, Sent())
+        Assert.Equal({"00 01 00 00 00"}, Sent())
         Assert.True(App.Comillo.IsOpen)
+
+        App.mnuConnect.PerformClick()
+        App.tabDRV8834.SelectedTab = App.tabExternalMStep
+        Connect()
+        Assert.Equal({"00 02 00 00 00"}, Sent())
+    End Sub
+
+    <Fact>
+    Sub ConnectToAPortThatIsGoneStaysDisconnected()
+        App.cmbCOMPorts.Items.Add("/dev/ttyUSB-unplugged")
+        App.cmbCOMPorts.SelectedItem = "/dev/ttyUSB-unplugged"
+        Answering(AddressOf App.mnuConnect.PerformClick)
+        Assert.False(App.Comillo.IsOpen)
+        Assert.Equal("Connect", App.mnuConnect.Text)
     End Sub
 
     <Fact>

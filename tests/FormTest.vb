@@ -41,6 +41,14 @@ Public MustInherit Class FormTest
         control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
+    ''' <summary>Runs an action, closing each message box that it opens.</summary>
+    Protected Sub Answering(ByVal action As Action)
+        Using closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot App).ToList().ForEach(Sub(f) f.Close())
+            action()
+        End Using
+    End Sub
+
     Protected Shared Sub Scroll(ByVal bar As TrackBar, ByVal value As Integer)
         bar.Value = value
         Raise(bar, "OnScroll", EventArgs.Empty)
