@@ -181,25 +181,25 @@ Partial Class frmWinApp
         '
         Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
-        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(MS_MOVE_STEPS, CONFIG_STEPS)
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 21)
         Me.FileToolStripMenuItem.Text = "File"
         '
         'ExitToolStripMenuItem
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
-        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(103, WRITE_GPIO_STEPPER)
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(103, 22)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'mnuConnect
         '
         Me.mnuConnect.Name = "mnuConnect"
-        Me.mnuConnect.Size = New System.Drawing.Size(59, CONFIG_STEPS)
+        Me.mnuConnect.Size = New System.Drawing.Size(59, 21)
         Me.mnuConnect.Text = "Connect"
         '
         'cmbCOMPorts
         '
         Me.cmbCOMPorts.Name = "cmbCOMPorts"
-        Me.cmbCOMPorts.Size = New System.Drawing.Size(121, CONFIG_STEPS)
+        Me.cmbCOMPorts.Size = New System.Drawing.Size(121, 21)
         '
         'Comillo
         '
@@ -238,9 +238,9 @@ Partial Class frmWinApp
         '
         'pnlSecretDoor
         '
-        Me.pnlSecretDoor.Location = New System.Drawing.Point(628, MS_MOVE_STEPS)
+        Me.pnlSecretDoor.Location = New System.Drawing.Point(628, 35)
         Me.pnlSecretDoor.Name = "pnlSecretDoor"
-        Me.pnlSecretDoor.Size = New System.Drawing.Size(WRITE_GPIO_STEPPER, 16)
+        Me.pnlSecretDoor.Size = New System.Drawing.Size(22, 16)
         Me.pnlSecretDoor.TabIndex = 7
         '
         'fraDebug
@@ -261,49 +261,49 @@ Partial Class frmWinApp
         '
         'txtByte4
         '
-        Me.txtByte4.Location = New System.Drawing.Point(153, MOVE_STEPS)
+        Me.txtByte4.Location = New System.Drawing.Point(153, 19)
         Me.txtByte4.Name = "txtByte4"
-        Me.txtByte4.Size = New System.Drawing.Size(28, STEPPER_CONFIG)
+        Me.txtByte4.Size = New System.Drawing.Size(28, 20)
         Me.txtByte4.TabIndex = 11
         Me.txtByte4.Text = "4"
         '
         'txtByte3
         '
-        Me.txtByte3.Location = New System.Drawing.Point(119, MOVE_STEPS)
+        Me.txtByte3.Location = New System.Drawing.Point(119, 19)
         Me.txtByte3.Name = "txtByte3"
-        Me.txtByte3.Size = New System.Drawing.Size(28, STEPPER_CONFIG)
+        Me.txtByte3.Size = New System.Drawing.Size(28, 20)
         Me.txtByte3.TabIndex = 10
         Me.txtByte3.Text = "3"
         '
         'txtByte2
         '
-        Me.txtByte2.Location = New System.Drawing.Point(85, MOVE_STEPS)
+        Me.txtByte2.Location = New System.Drawing.Point(85, 19)
         Me.txtByte2.Name = "txtByte2"
-        Me.txtByte2.Size = New System.Drawing.Size(28, STEPPER_CONFIG)
+        Me.txtByte2.Size = New System.Drawing.Size(28, 20)
         Me.txtByte2.TabIndex = 9
         Me.txtByte2.Text = "2"
         '
         'txtByte1
         '
-        Me.txtByte1.Location = New System.Drawing.Point(51, MOVE_STEPS)
+        Me.txtByte1.Location = New System.Drawing.Point(51, 19)
         Me.txtByte1.Name = "txtByte1"
-        Me.txtByte1.Size = New System.Drawing.Size(28, STEPPER_CONFIG)
+        Me.txtByte1.Size = New System.Drawing.Size(28, 20)
         Me.txtByte1.TabIndex = 8
         Me.txtByte1.Text = "1"
         '
         'txtByte0
         '
-        Me.txtByte0.Location = New System.Drawing.Point(STEPPER_STOP, MOVE_STEPS)
+        Me.txtByte0.Location = New System.Drawing.Point(17, 19)
         Me.txtByte0.Name = "txtByte0"
-        Me.txtByte0.Size = New System.Drawing.Size(28, STEPPER_CONFIG)
+        Me.txtByte0.Size = New System.Drawing.Size(28, 20)
         Me.txtByte0.TabIndex = 7
         Me.txtByte0.Text = "0"
         '
         'btnSendCommand
         '
-        Me.btnSendCommand.Location = New System.Drawing.Point(193, MOVE_STEPS)
+        Me.btnSendCommand.Location = New System.Drawing.Point(193, 19)
         Me.btnSendCommand.Name = "btnSendCommand"
-        Me.btnSendCommand.Size = New System.Drawing.Size(62, STEPPER_CONFIG)
+        Me.btnSendCommand.Size = New System.Drawing.Size(62, 20)
         Me.btnSendCommand.TabIndex = 6
         Me.btnSendCommand.Text = "SEND"
         Me.btnSendCommand.UseVisualStyleBackColor = True
@@ -313,20 +313,20 @@ Partial Class frmWinApp
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.stsComAck, Me.lblRevision})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 635)
         Me.StatusStrip1.Name = "StatusStrip1"
-        Me.StatusStrip1.Size = New System.Drawing.Size(917, WRITE_GPIO_STEPPER)
+        Me.StatusStrip1.Size = New System.Drawing.Size(917, 22)
         Me.StatusStrip1.TabIndex = 9
         Me.StatusStrip1.Text = "StatusStrip1"
         '
         'stsComAck
         '
         Me.stsComAck.Name = "stsComAck"
-        Me.stsComAck.Size = New System.Drawing.Size(24, STEPPER_STOP)
+        Me.stsComAck.Size = New System.Drawing.Size(24, 17)
         Me.stsComAck.Text = " - - "
         '
         'lblRevision
         '
         Me.lblRevision.Name = "lblRevision"
-        Me.lblRevision.Size = New System.Drawing.Size(119, STEPPER_STOP)
+        Me.lblRevision.Size = New System.Drawing.Size(119, 17)
         Me.lblRevision.Text = "Rev 0p2 March 9, 2012"
         '
         'grpPWM1
@@ -348,7 +348,7 @@ Partial Class frmWinApp
         Me.chkPWM1.AutoSize = True
         Me.chkPWM1.Location = New System.Drawing.Point(67, 86)
         Me.chkPWM1.Name = "chkPWM1"
-        Me.chkPWM1.Size = New System.Drawing.Size(78, STEPPER_STOP)
+        Me.chkPWM1.Size = New System.Drawing.Size(78, 17)
         Me.chkPWM1.TabIndex = 1
         Me.chkPWM1.Text = "ENABLE A"
         Me.chkPWM1.UseVisualStyleBackColor = True
@@ -367,7 +367,7 @@ Partial Class frmWinApp
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(474, 67)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(MS_STEPPER_STOP, 13)
+        Me.Label2.Size = New System.Drawing.Size(33, 13)
         Me.Label2.TabIndex = 1
         Me.Label2.Text = "100%"
         '
@@ -376,14 +376,14 @@ Partial Class frmWinApp
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(6, 67)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(CONFIG_STEPS, 13)
+        Me.Label1.Size = New System.Drawing.Size(21, 13)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "0%"
         '
         'sldPWM1
         '
         Me.sldPWM1.LargeChange = 8
-        Me.sldPWM1.Location = New System.Drawing.Point(MS_STEPPER_STOP, MOVE_STEPS)
+        Me.sldPWM1.Location = New System.Drawing.Point(33, 19)
         Me.sldPWM1.Maximum = 255
         Me.sldPWM1.Name = "sldPWM1"
         Me.sldPWM1.Size = New System.Drawing.Size(453, 45)
@@ -409,7 +409,7 @@ Partial Class frmWinApp
         Me.chkPWM2.AutoSize = True
         Me.chkPWM2.Location = New System.Drawing.Point(67, 89)
         Me.chkPWM2.Name = "chkPWM2"
-        Me.chkPWM2.Size = New System.Drawing.Size(72, STEPPER_STOP)
+        Me.chkPWM2.Size = New System.Drawing.Size(72, 17)
         Me.chkPWM2.TabIndex = 2
         Me.chkPWM2.Text = "PHASE A"
         Me.chkPWM2.UseVisualStyleBackColor = True
@@ -428,7 +428,7 @@ Partial Class frmWinApp
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(474, 67)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(MS_STEPPER_STOP, 13)
+        Me.Label4.Size = New System.Drawing.Size(33, 13)
         Me.Label4.TabIndex = 1
         Me.Label4.Text = "100%"
         '
@@ -437,14 +437,14 @@ Partial Class frmWinApp
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(6, 67)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(CONFIG_STEPS, 13)
+        Me.Label5.Size = New System.Drawing.Size(21, 13)
         Me.Label5.TabIndex = 1
         Me.Label5.Text = "0%"
         '
         'sldPWM2
         '
         Me.sldPWM2.LargeChange = 8
-        Me.sldPWM2.Location = New System.Drawing.Point(MS_STEPPER_STOP, MOVE_STEPS)
+        Me.sldPWM2.Location = New System.Drawing.Point(33, 19)
         Me.sldPWM2.Maximum = 255
         Me.sldPWM2.Name = "sldPWM2"
         Me.sldPWM2.Size = New System.Drawing.Size(453, 45)
@@ -470,7 +470,7 @@ Partial Class frmWinApp
         Me.chkPWM3.AutoSize = True
         Me.chkPWM3.Location = New System.Drawing.Point(67, 89)
         Me.chkPWM3.Name = "chkPWM3"
-        Me.chkPWM3.Size = New System.Drawing.Size(78, STEPPER_STOP)
+        Me.chkPWM3.Size = New System.Drawing.Size(78, 17)
         Me.chkPWM3.TabIndex = 3
         Me.chkPWM3.Text = "ENABLE B"
         Me.chkPWM3.UseVisualStyleBackColor = True
@@ -489,7 +489,7 @@ Partial Class frmWinApp
         Me.Label7.AutoSize = True
         Me.Label7.Location = New System.Drawing.Point(474, 67)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(MS_STEPPER_STOP, 13)
+        Me.Label7.Size = New System.Drawing.Size(33, 13)
         Me.Label7.TabIndex = 1
         Me.Label7.Text = "100%"
         '
@@ -498,14 +498,14 @@ Partial Class frmWinApp
         Me.Label8.AutoSize = True
         Me.Label8.Location = New System.Drawing.Point(6, 67)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(CONFIG_STEPS, 13)
+        Me.Label8.Size = New System.Drawing.Size(21, 13)
         Me.Label8.TabIndex = 1
         Me.Label8.Text = "0%"
         '
         'sldPWM3
         '
         Me.sldPWM3.LargeChange = 8
-        Me.sldPWM3.Location = New System.Drawing.Point(MS_STEPPER_STOP, MOVE_STEPS)
+        Me.sldPWM3.Location = New System.Drawing.Point(33, 19)
         Me.sldPWM3.Maximum = 255
         Me.sldPWM3.Name = "sldPWM3"
         Me.sldPWM3.Size = New System.Drawing.Size(453, 45)
@@ -531,7 +531,7 @@ Partial Class frmWinApp
         Me.chkPWM4.AutoSize = True
         Me.chkPWM4.Location = New System.Drawing.Point(67, 89)
         Me.chkPWM4.Name = "chkPWM4"
-        Me.chkPWM4.Size = New System.Drawing.Size(72, STEPPER_STOP)
+        Me.chkPWM4.Size = New System.Drawing.Size(72, 17)
         Me.chkPWM4.TabIndex = 4
         Me.chkPWM4.Text = "PHASE B"
         Me.chkPWM4.UseVisualStyleBackColor = True
@@ -550,7 +550,7 @@ Partial Class frmWinApp
         Me.Label10.AutoSize = True
         Me.Label10.Location = New System.Drawing.Point(474, 67)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(MS_STEPPER_STOP, 13)
+        Me.Label10.Size = New System.Drawing.Size(33, 13)
         Me.Label10.TabIndex = 1
         Me.Label10.Text = "100%"
         '
@@ -559,14 +559,14 @@ Partial Class frmWinApp
         Me.Label11.AutoSize = True
         Me.Label11.Location = New System.Drawing.Point(6, 67)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(CONFIG_STEPS, 13)
+        Me.Label11.Size = New System.Drawing.Size(21, 13)
         Me.Label11.TabIndex = 1
         Me.Label11.Text = "0%"
         '
         'sldPWM4
         '
         Me.sldPWM4.LargeChange = 8
-        Me.sldPWM4.Location = New System.Drawing.Point(MS_STEPPER_STOP, MOVE_STEPS)
+        Me.sldPWM4.Location = New System.Drawing.Point(33, 19)
         Me.sldPWM4.Maximum = 255
         Me.sldPWM4.Name = "sldPWM4"
         Me.sldPWM4.Size = New System.Drawing.Size(453, 45)
@@ -578,7 +578,7 @@ Partial Class frmWinApp
         Me.chkDecayA.AutoSize = True
         Me.chkDecayA.Location = New System.Drawing.Point(16, 42)
         Me.chkDecayA.Name = "chkDecayA"
-        Me.chkDecayA.Size = New System.Drawing.Size(67, STEPPER_STOP)
+        Me.chkDecayA.Size = New System.Drawing.Size(67, 17)
         Me.chkDecayA.TabIndex = 30
         Me.chkDecayA.Text = "Decay A"
         Me.chkDecayA.UseVisualStyleBackColor = True
@@ -586,9 +586,9 @@ Partial Class frmWinApp
         'chknSLEEP
         '
         Me.chknSLEEP.AutoSize = True
-        Me.chknSLEEP.Location = New System.Drawing.Point(16, MOVE_STEPS)
+        Me.chknSLEEP.Location = New System.Drawing.Point(16, 19)
         Me.chknSLEEP.Name = "chknSLEEP"
-        Me.chknSLEEP.Size = New System.Drawing.Size(66, STEPPER_STOP)
+        Me.chknSLEEP.Size = New System.Drawing.Size(66, 17)
         Me.chknSLEEP.TabIndex = 30
         Me.chknSLEEP.Text = "nSLEEP"
         Me.chknSLEEP.UseVisualStyleBackColor = True
@@ -614,7 +614,7 @@ Partial Class frmWinApp
         Me.tabDualHBridge.Controls.Add(Me.grpPWM1)
         Me.tabDualHBridge.Controls.Add(Me.grpPWM3)
         Me.tabDualHBridge.Controls.Add(Me.grpPWM2)
-        Me.tabDualHBridge.Location = New System.Drawing.Point(4, WRITE_GPIO_STEPPER)
+        Me.tabDualHBridge.Location = New System.Drawing.Point(4, 22)
         Me.tabDualHBridge.Name = "tabDualHBridge"
         Me.tabDualHBridge.Padding = New System.Windows.Forms.Padding(3)
         Me.tabDualHBridge.Size = New System.Drawing.Size(885, 495)
@@ -630,7 +630,7 @@ Partial Class frmWinApp
         Me.grpControlLines.Location = New System.Drawing.Point(533, 14)
         Me.grpControlLines.Name = "grpControlLines"
         Me.grpControlLines.Size = New System.Drawing.Size(242, 112)
-        Me.grpControlLines.TabIndex = MS_STEPPER_START
+        Me.grpControlLines.TabIndex = 32
         Me.grpControlLines.TabStop = False
         Me.grpControlLines.Text = "Dual H Bridge Control Lines"
         '
@@ -639,7 +639,7 @@ Partial Class frmWinApp
         Me.chkDecayB.AutoSize = True
         Me.chkDecayB.Location = New System.Drawing.Point(16, 65)
         Me.chkDecayB.Name = "chkDecayB"
-        Me.chkDecayB.Size = New System.Drawing.Size(67, STEPPER_STOP)
+        Me.chkDecayB.Size = New System.Drawing.Size(67, 17)
         Me.chkDecayB.TabIndex = 30
         Me.chkDecayB.Text = "Decay B"
         Me.chkDecayB.UseVisualStyleBackColor = True
@@ -649,7 +649,7 @@ Partial Class frmWinApp
         Me.chkMode1.AutoSize = True
         Me.chkMode1.Location = New System.Drawing.Point(16, 86)
         Me.chkMode1.Name = "chkMode1"
-        Me.chkMode1.Size = New System.Drawing.Size(62, STEPPER_STOP)
+        Me.chkMode1.Size = New System.Drawing.Size(62, 17)
         Me.chkMode1.TabIndex = 30
         Me.chkMode1.Text = "Mode 1"
         Me.chkMode1.UseVisualStyleBackColor = True
@@ -685,14 +685,14 @@ Partial Class frmWinApp
         Me.lblChoppingCurrentB.ForeColor = System.Drawing.Color.Chartreuse
         Me.lblChoppingCurrentB.Location = New System.Drawing.Point(16, 78)
         Me.lblChoppingCurrentB.Name = "lblChoppingCurrentB"
-        Me.lblChoppingCurrentB.Size = New System.Drawing.Size(84, MS_STEPPER_STOP)
+        Me.lblChoppingCurrentB.Size = New System.Drawing.Size(84, 33)
         Me.lblChoppingCurrentB.TabIndex = 5
         Me.lblChoppingCurrentB.Text = "00.00"
         '
         'lblVREFB
         '
         Me.lblVREFB.AutoSize = True
-        Me.lblVREFB.Location = New System.Drawing.Point(92, STEPPER_STOP)
+        Me.lblVREFB.Location = New System.Drawing.Point(92, 17)
         Me.lblVREFB.Name = "lblVREFB"
         Me.lblVREFB.Size = New System.Drawing.Size(64, 13)
         Me.lblVREFB.TabIndex = 2
@@ -738,14 +738,14 @@ Partial Class frmWinApp
         Me.lblChoppingCurrentA.ForeColor = System.Drawing.Color.Chartreuse
         Me.lblChoppingCurrentA.Location = New System.Drawing.Point(16, 78)
         Me.lblChoppingCurrentA.Name = "lblChoppingCurrentA"
-        Me.lblChoppingCurrentA.Size = New System.Drawing.Size(84, MS_STEPPER_STOP)
+        Me.lblChoppingCurrentA.Size = New System.Drawing.Size(84, 33)
         Me.lblChoppingCurrentA.TabIndex = 5
         Me.lblChoppingCurrentA.Text = "00.00"
         '
         'lblVREFA
         '
         Me.lblVREFA.AutoSize = True
-        Me.lblVREFA.Location = New System.Drawing.Point(92, STEPPER_STOP)
+        Me.lblVREFA.Location = New System.Drawing.Point(92, 17)
         Me.lblVREFA.Name = "lblVREFA"
         Me.lblVREFA.Size = New System.Drawing.Size(64, 13)
         Me.lblVREFA.TabIndex = 2
@@ -766,7 +766,7 @@ Partial Class frmWinApp
         Me.tabInternalMStep.Controls.Add(Me.GroupBox2)
         Me.tabInternalMStep.Controls.Add(Me.grpControlLines2)
         Me.tabInternalMStep.Controls.Add(Me.GroupBox4)
-        Me.tabInternalMStep.Location = New System.Drawing.Point(4, WRITE_GPIO_STEPPER)
+        Me.tabInternalMStep.Location = New System.Drawing.Point(4, 22)
         Me.tabInternalMStep.Name = "tabInternalMStep"
         Me.tabInternalMStep.Padding = New System.Windows.Forms.Padding(3)
         Me.tabInternalMStep.Size = New System.Drawing.Size(885, 495)
@@ -782,7 +782,7 @@ Partial Class frmWinApp
         Me.GroupBox2.Location = New System.Drawing.Point(518, 236)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(252, 153)
-        Me.GroupBox2.TabIndex = MS_STEPPER_START
+        Me.GroupBox2.TabIndex = 32
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Current Control VREF A"
         '
@@ -804,14 +804,14 @@ Partial Class frmWinApp
         Me.lblChoppingCurrentA2.ForeColor = System.Drawing.Color.Chartreuse
         Me.lblChoppingCurrentA2.Location = New System.Drawing.Point(16, 78)
         Me.lblChoppingCurrentA2.Name = "lblChoppingCurrentA2"
-        Me.lblChoppingCurrentA2.Size = New System.Drawing.Size(84, MS_STEPPER_STOP)
+        Me.lblChoppingCurrentA2.Size = New System.Drawing.Size(84, 33)
         Me.lblChoppingCurrentA2.TabIndex = 5
         Me.lblChoppingCurrentA2.Text = "00.00"
         '
         'lblVREFA2
         '
         Me.lblVREFA2.AutoSize = True
-        Me.lblVREFA2.Location = New System.Drawing.Point(92, STEPPER_STOP)
+        Me.lblVREFA2.Location = New System.Drawing.Point(92, 17)
         Me.lblVREFA2.Name = "lblVREFA2"
         Me.lblVREFA2.Size = New System.Drawing.Size(64, 13)
         Me.lblVREFA2.TabIndex = 2
@@ -844,48 +844,48 @@ Partial Class frmWinApp
         '
         Me.cmbResolution.FormattingEnabled = True
         Me.cmbResolution.Items.AddRange(New Object() {"Full Step", "Half Step", "Quad Step", "Eight Step", "16th Step", "32th Step"})
-        Me.cmbResolution.Location = New System.Drawing.Point(MS_STEPPER_SPEED, 134)
+        Me.cmbResolution.Location = New System.Drawing.Point(34, 134)
         Me.cmbResolution.Name = "cmbResolution"
-        Me.cmbResolution.Size = New System.Drawing.Size(183, CONFIG_STEPS)
+        Me.cmbResolution.Size = New System.Drawing.Size(183, 21)
         Me.cmbResolution.TabIndex = 23
         '
         'chkDECAYA2
         '
         Me.chkDECAYA2.AutoSize = True
-        Me.chkDECAYA2.Location = New System.Drawing.Point(MS_MOVE_STEPS, 101)
+        Me.chkDECAYA2.Location = New System.Drawing.Point(35, 101)
         Me.chkDECAYA2.Name = "chkDECAYA2"
-        Me.chkDECAYA2.Size = New System.Drawing.Size(72, STEPPER_STOP)
-        Me.chkDECAYA2.TabIndex = WRITE_GPIO_STEPPER
+        Me.chkDECAYA2.Size = New System.Drawing.Size(72, 17)
+        Me.chkDECAYA2.TabIndex = 22
         Me.chkDECAYA2.Text = "DECAY A"
         Me.chkDECAYA2.UseVisualStyleBackColor = True
         '
         'chkNSLEEP2
         '
         Me.chkNSLEEP2.AutoSize = True
-        Me.chkNSLEEP2.Location = New System.Drawing.Point(MS_MOVE_STEPS, MS_STEPPER_START)
+        Me.chkNSLEEP2.Location = New System.Drawing.Point(35, 32)
         Me.chkNSLEEP2.Name = "chkNSLEEP2"
-        Me.chkNSLEEP2.Size = New System.Drawing.Size(66, STEPPER_STOP)
-        Me.chkNSLEEP2.TabIndex = WRITE_GPIO_STEPPER
+        Me.chkNSLEEP2.Size = New System.Drawing.Size(66, 17)
+        Me.chkNSLEEP2.TabIndex = 22
         Me.chkNSLEEP2.Text = "nSLEEP"
         Me.chkNSLEEP2.UseVisualStyleBackColor = True
         '
         'chkDIR
         '
         Me.chkDIR.AutoSize = True
-        Me.chkDIR.Location = New System.Drawing.Point(MS_MOVE_STEPS, 78)
+        Me.chkDIR.Location = New System.Drawing.Point(35, 78)
         Me.chkDIR.Name = "chkDIR"
-        Me.chkDIR.Size = New System.Drawing.Size(45, STEPPER_STOP)
-        Me.chkDIR.TabIndex = WRITE_GPIO_STEPPER
+        Me.chkDIR.Size = New System.Drawing.Size(45, 17)
+        Me.chkDIR.TabIndex = 22
         Me.chkDIR.Text = "DIR"
         Me.chkDIR.UseVisualStyleBackColor = True
         '
         'chkNENABLE
         '
         Me.chkNENABLE.AutoSize = True
-        Me.chkNENABLE.Location = New System.Drawing.Point(MS_MOVE_STEPS, 55)
+        Me.chkNENABLE.Location = New System.Drawing.Point(35, 55)
         Me.chkNENABLE.Name = "chkNENABLE"
-        Me.chkNENABLE.Size = New System.Drawing.Size(74, STEPPER_STOP)
-        Me.chkNENABLE.TabIndex = WRITE_GPIO_STEPPER
+        Me.chkNENABLE.Size = New System.Drawing.Size(74, 17)
+        Me.chkNENABLE.TabIndex = 22
         Me.chkNENABLE.Text = "nENABLE"
         Me.chkNENABLE.UseVisualStyleBackColor = True
         '
@@ -908,10 +908,10 @@ Partial Class frmWinApp
         Me.GroupBox4.Controls.Add(Me.numStartingSpeed)
         Me.GroupBox4.Controls.Add(Me.Label12)
         Me.GroupBox4.Controls.Add(Me.numAccelRate)
-        Me.GroupBox4.Location = New System.Drawing.Point(STEPPER_SPEED, 16)
+        Me.GroupBox4.Location = New System.Drawing.Point(18, 16)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(494, 373)
-        Me.GroupBox4.TabIndex = CONFIG_STEPS
+        Me.GroupBox4.TabIndex = 21
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Motion Control"
         '
@@ -931,7 +931,7 @@ Partial Class frmWinApp
         Me.numStoppingSpeed.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numStoppingSpeed.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numStoppingSpeed.Name = "numStoppingSpeed"
-        Me.numStoppingSpeed.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
+        Me.numStoppingSpeed.Size = New System.Drawing.Size(66, 20)
         Me.numStoppingSpeed.TabIndex = 23
         Me.numStoppingSpeed.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
@@ -950,7 +950,7 @@ Partial Class frmWinApp
         Me.Label49.Location = New System.Drawing.Point(302, 245)
         Me.Label49.Name = "Label49"
         Me.Label49.Size = New System.Drawing.Size(132, 13)
-        Me.Label49.TabIndex = WRITE_GPIO_STEPPER
+        Me.Label49.TabIndex = 22
         Me.Label49.Tag = ""
         Me.Label49.Text = "Steps To Stop  (1 - 65536)"
         '
@@ -960,7 +960,7 @@ Partial Class frmWinApp
         Me.Label13.Location = New System.Drawing.Point(300, 211)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(110, 13)
-        Me.Label13.TabIndex = WRITE_GPIO_STEPPER
+        Me.Label13.TabIndex = 22
         Me.Label13.Text = "# of Steps (1 - 65536)"
         '
         'numStepsToStop
@@ -969,8 +969,8 @@ Partial Class frmWinApp
         Me.numStepsToStop.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numStepsToStop.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numStepsToStop.Name = "numStepsToStop"
-        Me.numStepsToStop.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numStepsToStop.TabIndex = STEPPER_CONFIG
+        Me.numStepsToStop.Size = New System.Drawing.Size(66, 20)
+        Me.numStepsToStop.TabIndex = 20
         Me.numStepsToStop.Value = New Decimal(New Integer() {800, 0, 0, 0})
         '
         'numNumberSteps
@@ -979,26 +979,26 @@ Partial Class frmWinApp
         Me.numNumberSteps.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numNumberSteps.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numNumberSteps.Name = "numNumberSteps"
-        Me.numNumberSteps.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numNumberSteps.TabIndex = STEPPER_CONFIG
+        Me.numNumberSteps.Size = New System.Drawing.Size(66, 20)
+        Me.numNumberSteps.TabIndex = 20
         Me.numNumberSteps.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.numPPS.Maximum = 32000
         Me.numPPS.Minimum = 61
         '
         'numDesiredSpeed
         '
-        Me.numDesiredSpeed.Location = New System.Drawing.Point(STEPPER_SPEED, 238)
+        Me.numDesiredSpeed.Location = New System.Drawing.Point(18, 238)
         Me.numDesiredSpeed.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numDesiredSpeed.Minimum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.numDesiredSpeed.Name = "numDesiredSpeed"
-        Me.numDesiredSpeed.Size = New System.Drawing.Size(67, STEPPER_CONFIG)
-        Me.numDesiredSpeed.TabIndex = CONFIG_STEPS
+        Me.numDesiredSpeed.Size = New System.Drawing.Size(67, 20)
+        Me.numDesiredSpeed.TabIndex = 21
         Me.numDesiredSpeed.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         '
         'numPPS
         '
         Me.numPPS.LargeChange = 100
-        Me.numPPS.Location = New System.Drawing.Point(16, CONFIG_STEPS)
+        Me.numPPS.Location = New System.Drawing.Point(16, 21)
         Me.numPPS.Name = "numPPS"
         Me.numPPS.Size = New System.Drawing.Size(442, 45)
         Me.numPPS.TabIndex = 3
@@ -1013,7 +1013,7 @@ Partial Class frmWinApp
         Me.btnUpdateSpeed.Location = New System.Drawing.Point(153, 311)
         Me.btnUpdateSpeed.Name = "btnUpdateSpeed"
         Me.btnUpdateSpeed.Size = New System.Drawing.Size(85, 23)
-        Me.btnUpdateSpeed.TabIndex = MOVE_STEPS
+        Me.btnUpdateSpeed.TabIndex = 19
         Me.btnUpdateSpeed.Text = "Update Speed"
         Me.btnUpdateSpeed.UseVisualStyleBackColor = True
         '
@@ -1024,7 +1024,7 @@ Partial Class frmWinApp
         Me.btnStartSteps.Location = New System.Drawing.Point(16, 311)
         Me.btnStartSteps.Name = "btnStartSteps"
         Me.btnStartSteps.Size = New System.Drawing.Size(69, 23)
-        Me.btnStartSteps.TabIndex = STEPPER_SPEED
+        Me.btnStartSteps.TabIndex = 18
         Me.btnStartSteps.Text = "Start Steps"
         Me.btnStartSteps.UseVisualStyleBackColor = True
         '
@@ -1048,12 +1048,12 @@ Partial Class frmWinApp
         '
         'numStartingSpeed
         '
-        Me.numStartingSpeed.Location = New System.Drawing.Point(STEPPER_STOP, 204)
+        Me.numStartingSpeed.Location = New System.Drawing.Point(17, 204)
         Me.numStartingSpeed.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.numStartingSpeed.Minimum = New Decimal(New Integer() {128, 0, 0, 0})
         Me.numStartingSpeed.Name = "numStartingSpeed"
-        Me.numStartingSpeed.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numStartingSpeed.TabIndex = STEPPER_STOP
+        Me.numStartingSpeed.Size = New System.Drawing.Size(66, 20)
+        Me.numStartingSpeed.TabIndex = 17
         Me.numStartingSpeed.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'Label12
@@ -1067,11 +1067,11 @@ Partial Class frmWinApp
         '
         'numAccelRate
         '
-        Me.numAccelRate.Location = New System.Drawing.Point(STEPPER_SPEED, 269)
+        Me.numAccelRate.Location = New System.Drawing.Point(18, 269)
         Me.numAccelRate.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numAccelRate.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numAccelRate.Name = "numAccelRate"
-        Me.numAccelRate.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
+        Me.numAccelRate.Size = New System.Drawing.Size(66, 20)
         Me.numAccelRate.TabIndex = 16
         Me.numAccelRate.Value = New Decimal(New Integer() {50, 0, 0, 0})
         '
@@ -1080,7 +1080,7 @@ Partial Class frmWinApp
         Me.tabExternalMStep.BackColor = System.Drawing.SystemColors.Control
         Me.tabExternalMStep.Controls.Add(Me.GroupBox7)
         Me.tabExternalMStep.Controls.Add(Me.GroupBox3)
-        Me.tabExternalMStep.Location = New System.Drawing.Point(4, WRITE_GPIO_STEPPER)
+        Me.tabExternalMStep.Location = New System.Drawing.Point(4, 22)
         Me.tabExternalMStep.Name = "tabExternalMStep"
         Me.tabExternalMStep.Padding = New System.Windows.Forms.Padding(3)
         Me.tabExternalMStep.Size = New System.Drawing.Size(885, 495)
@@ -1095,7 +1095,7 @@ Partial Class frmWinApp
         Me.GroupBox7.Location = New System.Drawing.Point(518, 16)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(252, 182)
-        Me.GroupBox7.TabIndex = MS_STEPPER_STOP
+        Me.GroupBox7.TabIndex = 33
         Me.GroupBox7.TabStop = False
         Me.GroupBox7.Text = "Internal Indexer Control Lines"
         '
@@ -1103,28 +1103,28 @@ Partial Class frmWinApp
         '
         Me.cmbResolution2.FormattingEnabled = True
         Me.cmbResolution2.Items.AddRange(New Object() {"1/512", "1/256", "1/128", "1/64", "1/32", "1/16", "Eight", "Quad"})
-        Me.cmbResolution2.Location = New System.Drawing.Point(MS_MOVE_STEPS, 78)
+        Me.cmbResolution2.Location = New System.Drawing.Point(35, 78)
         Me.cmbResolution2.Name = "cmbResolution2"
-        Me.cmbResolution2.Size = New System.Drawing.Size(183, CONFIG_STEPS)
+        Me.cmbResolution2.Size = New System.Drawing.Size(183, 21)
         Me.cmbResolution2.TabIndex = 23
         '
         'chknSLEEP3
         '
         Me.chknSLEEP3.AutoSize = True
-        Me.chknSLEEP3.Location = New System.Drawing.Point(MS_MOVE_STEPS, MS_STEPPER_START)
+        Me.chknSLEEP3.Location = New System.Drawing.Point(35, 32)
         Me.chknSLEEP3.Name = "chknSLEEP3"
-        Me.chknSLEEP3.Size = New System.Drawing.Size(66, STEPPER_STOP)
-        Me.chknSLEEP3.TabIndex = WRITE_GPIO_STEPPER
+        Me.chknSLEEP3.Size = New System.Drawing.Size(66, 17)
+        Me.chknSLEEP3.TabIndex = 22
         Me.chknSLEEP3.Text = "nSLEEP"
         Me.chknSLEEP3.UseVisualStyleBackColor = True
         '
         'chkDIR2
         '
         Me.chkDIR2.AutoSize = True
-        Me.chkDIR2.Location = New System.Drawing.Point(MS_MOVE_STEPS, 55)
+        Me.chkDIR2.Location = New System.Drawing.Point(35, 55)
         Me.chkDIR2.Name = "chkDIR2"
-        Me.chkDIR2.Size = New System.Drawing.Size(45, STEPPER_STOP)
-        Me.chkDIR2.TabIndex = WRITE_GPIO_STEPPER
+        Me.chkDIR2.Size = New System.Drawing.Size(45, 17)
+        Me.chkDIR2.TabIndex = 22
         Me.chkDIR2.Text = "DIR"
         Me.chkDIR2.UseVisualStyleBackColor = True
         '
@@ -1147,10 +1147,10 @@ Partial Class frmWinApp
         Me.GroupBox3.Controls.Add(Me.numStartingSpeed2)
         Me.GroupBox3.Controls.Add(Me.Label16)
         Me.GroupBox3.Controls.Add(Me.numAccelRate2)
-        Me.GroupBox3.Location = New System.Drawing.Point(STEPPER_SPEED, 16)
+        Me.GroupBox3.Location = New System.Drawing.Point(18, 16)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(494, 373)
-        Me.GroupBox3.TabIndex = WRITE_GPIO_STEPPER
+        Me.GroupBox3.TabIndex = 22
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Motion Control"
         '
@@ -1169,7 +1169,7 @@ Partial Class frmWinApp
         Me.Label17.Location = New System.Drawing.Point(302, 276)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(93, 13)
-        Me.Label17.TabIndex = WRITE_GPIO_STEPPER
+        Me.Label17.TabIndex = 22
         Me.Label17.Tag = ""
         Me.Label17.Text = "Stop Speed (PPS)"
         '
@@ -1179,7 +1179,7 @@ Partial Class frmWinApp
         Me.Label6.Location = New System.Drawing.Point(302, 245)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(132, 13)
-        Me.Label6.TabIndex = WRITE_GPIO_STEPPER
+        Me.Label6.TabIndex = 22
         Me.Label6.Tag = ""
         Me.Label6.Text = "Steps To Stop  (1 - 65536)"
         '
@@ -1189,7 +1189,7 @@ Partial Class frmWinApp
         Me.Label9.Location = New System.Drawing.Point(300, 211)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(110, 13)
-        Me.Label9.TabIndex = WRITE_GPIO_STEPPER
+        Me.Label9.TabIndex = 22
         Me.Label9.Text = "# of Steps (1 - 65536)"
         '
         'numStoppingSpeed2
@@ -1198,8 +1198,8 @@ Partial Class frmWinApp
         Me.numStoppingSpeed2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numStoppingSpeed2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numStoppingSpeed2.Name = "numStoppingSpeed2"
-        Me.numStoppingSpeed2.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numStoppingSpeed2.TabIndex = STEPPER_CONFIG
+        Me.numStoppingSpeed2.Size = New System.Drawing.Size(66, 20)
+        Me.numStoppingSpeed2.TabIndex = 20
         Me.numStoppingSpeed2.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'numStepsToStop2
@@ -1208,8 +1208,8 @@ Partial Class frmWinApp
         Me.numStepsToStop2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numStepsToStop2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numStepsToStop2.Name = "numStepsToStop2"
-        Me.numStepsToStop2.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numStepsToStop2.TabIndex = STEPPER_CONFIG
+        Me.numStepsToStop2.Size = New System.Drawing.Size(66, 20)
+        Me.numStepsToStop2.TabIndex = 20
         Me.numStepsToStop2.Value = New Decimal(New Integer() {800, 0, 0, 0})
         '
         'numNumberSteps2
@@ -1218,26 +1218,26 @@ Partial Class frmWinApp
         Me.numNumberSteps2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numNumberSteps2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numNumberSteps2.Name = "numNumberSteps2"
-        Me.numNumberSteps2.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numNumberSteps2.TabIndex = STEPPER_CONFIG
+        Me.numNumberSteps2.Size = New System.Drawing.Size(66, 20)
+        Me.numNumberSteps2.TabIndex = 20
         Me.numNumberSteps2.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.numPPS2.Maximum = 32000
         Me.numPPS2.Minimum = 61
         '
         'numDesiredSpeed2
         '
-        Me.numDesiredSpeed2.Location = New System.Drawing.Point(STEPPER_SPEED, 238)
+        Me.numDesiredSpeed2.Location = New System.Drawing.Point(18, 238)
         Me.numDesiredSpeed2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numDesiredSpeed2.Minimum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.numDesiredSpeed2.Name = "numDesiredSpeed2"
-        Me.numDesiredSpeed2.Size = New System.Drawing.Size(67, STEPPER_CONFIG)
-        Me.numDesiredSpeed2.TabIndex = CONFIG_STEPS
+        Me.numDesiredSpeed2.Size = New System.Drawing.Size(67, 20)
+        Me.numDesiredSpeed2.TabIndex = 21
         Me.numDesiredSpeed2.Value = New Decimal(New Integer() {1000, 0, 0, 0})
         '
         'numPPS2
         '
         Me.numPPS2.LargeChange = 100
-        Me.numPPS2.Location = New System.Drawing.Point(16, CONFIG_STEPS)
+        Me.numPPS2.Location = New System.Drawing.Point(16, 21)
         Me.numPPS2.Name = "numPPS2"
         Me.numPPS2.Size = New System.Drawing.Size(442, 45)
         Me.numPPS2.TabIndex = 3
@@ -1252,7 +1252,7 @@ Partial Class frmWinApp
         Me.btnUpdateSpeed2.Location = New System.Drawing.Point(153, 311)
         Me.btnUpdateSpeed2.Name = "btnUpdateSpeed2"
         Me.btnUpdateSpeed2.Size = New System.Drawing.Size(85, 23)
-        Me.btnUpdateSpeed2.TabIndex = MOVE_STEPS
+        Me.btnUpdateSpeed2.TabIndex = 19
         Me.btnUpdateSpeed2.Text = "Update Speed"
         Me.btnUpdateSpeed2.UseVisualStyleBackColor = True
         '
@@ -1263,7 +1263,7 @@ Partial Class frmWinApp
         Me.btnStartSteps2.Location = New System.Drawing.Point(16, 311)
         Me.btnStartSteps2.Name = "btnStartSteps2"
         Me.btnStartSteps2.Size = New System.Drawing.Size(69, 23)
-        Me.btnStartSteps2.TabIndex = STEPPER_SPEED
+        Me.btnStartSteps2.TabIndex = 18
         Me.btnStartSteps2.Text = "Start Steps"
         Me.btnStartSteps2.UseVisualStyleBackColor = True
         '
@@ -1287,12 +1287,12 @@ Partial Class frmWinApp
         '
         'numStartingSpeed2
         '
-        Me.numStartingSpeed2.Location = New System.Drawing.Point(STEPPER_STOP, 204)
+        Me.numStartingSpeed2.Location = New System.Drawing.Point(17, 204)
         Me.numStartingSpeed2.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.numStartingSpeed2.Minimum = New Decimal(New Integer() {128, 0, 0, 0})
         Me.numStartingSpeed2.Name = "numStartingSpeed2"
-        Me.numStartingSpeed2.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
-        Me.numStartingSpeed2.TabIndex = STEPPER_STOP
+        Me.numStartingSpeed2.Size = New System.Drawing.Size(66, 20)
+        Me.numStartingSpeed2.TabIndex = 17
         Me.numStartingSpeed2.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'Label16
@@ -1306,11 +1306,11 @@ Partial Class frmWinApp
         '
         'numAccelRate2
         '
-        Me.numAccelRate2.Location = New System.Drawing.Point(STEPPER_SPEED, 269)
+        Me.numAccelRate2.Location = New System.Drawing.Point(18, 269)
         Me.numAccelRate2.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.numAccelRate2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numAccelRate2.Name = "numAccelRate2"
-        Me.numAccelRate2.Size = New System.Drawing.Size(66, STEPPER_CONFIG)
+        Me.numAccelRate2.Size = New System.Drawing.Size(66, 20)
         Me.numAccelRate2.TabIndex = 16
         Me.numAccelRate2.Value = New Decimal(New Integer() {50, 0, 0, 0})
         '
@@ -1320,7 +1320,7 @@ Partial Class frmWinApp
         Me.chkConfig.Enabled = False
         Me.chkConfig.Location = New System.Drawing.Point(553, 92)
         Me.chkConfig.Name = "chkConfig"
-        Me.chkConfig.Size = New System.Drawing.Size(56, STEPPER_STOP)
+        Me.chkConfig.Size = New System.Drawing.Size(56, 17)
         Me.chkConfig.TabIndex = 31
         Me.chkConfig.Text = "Config"
         Me.chkConfig.UseVisualStyleBackColor = True
@@ -1330,7 +1330,7 @@ Partial Class frmWinApp
         Me.PictureBox23.BackgroundImage = My.Resources.Resources.AccelDecelGraph
         Me.PictureBox23.Image = My.Resources.Resources.AccelDecelGraph1
         Me.PictureBox23.InitialImage = My.Resources.Resources.AccelDecelGraph
-        Me.PictureBox23.Location = New System.Drawing.Point(STEPPER_SPEED, 61)
+        Me.PictureBox23.Location = New System.Drawing.Point(18, 61)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(388, 114)
         Me.PictureBox23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -1342,7 +1342,7 @@ Partial Class frmWinApp
         Me.PictureBox1.BackgroundImage = My.Resources.Resources.AccelDecelGraph
         Me.PictureBox1.Image = My.Resources.Resources.AccelDecelGraph
         Me.PictureBox1.InitialImage = My.Resources.Resources.AccelDecelGraph
-        Me.PictureBox1.Location = New System.Drawing.Point(STEPPER_SPEED, 61)
+        Me.PictureBox1.Location = New System.Drawing.Point(18, 61)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(388, 114)
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
