@@ -5,7 +5,7 @@ Partial Class frmWinApp
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuConnect As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Comillo As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents btnSendCommand As System.Windows.Forms.Button
     Friend WithEvents txtByte0 As System.Windows.Forms.TextBox

@@ -36,14 +36,10 @@ Partial Public Class frmWinApp
     End Sub
 
     Private Sub ConnectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnect.Click
-        Dim SerialPort1 As SerialPort
         If mnuConnect.Text = "Connect" Then
             ' With Resume Next in force, failures are found only by the Err.Number checks below,
             ' not by exceptions.
             On Error Resume Next
-            ' SerialPort is a class, so this is the same object as Comillo, and the settings below
-            ' apply to Comillo.
-            SerialPort1 = Comillo
             With SerialPort1
                 .DataBits = 8
                 .Parity = Parity.None
@@ -58,7 +54,7 @@ Partial Public Class frmWinApp
                 Err.Clear()
             Else
 
-                Comillo.Open()
+                SerialPort1.Open()
 
                 txtByte0.Text = 0
 
@@ -80,18 +76,15 @@ Partial Public Class frmWinApp
 
                 ' Resume Next carries on past a failed Open(), and the send routine's handlers clear
                 ' Err, so a failure to open is found here by the port still being closed.
-                If Not Comillo.IsOpen Then
-                    MsgBox("Com" & Comillo.PortName & " is not available." & vbCrLf & Err.Description)
+                If Not SerialPort1.IsOpen Then
+                    MsgBox("Com" & SerialPort1.PortName & " is not available." & vbCrLf & Err.Description)
                     Err.Clear()
                 Else
                     mnuConnect.Text = "Disconnect"
                 End If
             End If
-
-            ' This only drops the local reference. Comillo stays open.
-            SerialPort1 = Nothing
         Else
-            Comillo.Close()
+            SerialPort1.Close()
             mnuConnect.Text = "Connect"
         End If
 
@@ -100,8 +93,8 @@ Partial Public Class frmWinApp
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' End stops the process at once, so the port is closed here first.
-        If Comillo.IsOpen Then
-            Comillo.Close()
+        If SerialPort1.IsOpen Then
+            SerialPort1.Close()
         End If
         End
     End Sub
@@ -125,13 +118,13 @@ Partial Public Class frmWinApp
         ' Two handlers tell a failed write (no open port) apart from a failed read (no
         ' acknowledgement).
         On Error GoTo nocom
-        Comillo.Write(newMsg, 0, 5)
+        SerialPort1.Write(newMsg, 0, 5)
         On Error GoTo noreception
         ' The board answers each five-byte command with three bytes, which may come in more than
         ' one read.
         Dim count As Integer = 0
         Do While count < 3
-            count += Comillo.Read(buffer, count, 3 - count)
+            count += SerialPort1.Read(buffer, count, 3 - count)
         Loop
         stsComAck.Text = ""
 

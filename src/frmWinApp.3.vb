@@ -148,9 +148,9 @@ Partial Public Class frmWinApp
         txtByte2.Text = CStr(0)
         txtByte3.Text = CStr(0)
         txtByte4.Text = CStr(0)
-        ' The mode is sent only while Comillo is open. With the port closed, entering the tab
+        ' The mode is sent only while SerialPort1 is open. With the port closed, entering the tab
         ' changes only the controls.
-        If Comillo.IsOpen Then
+        If SerialPort1.IsOpen Then
             Call btnSendCommand_Click_1(sender, e)
         End If
         ' InitComplete is False only while nSLEEP is cleared, so the tab always opens with that
@@ -170,7 +170,7 @@ Partial Public Class frmWinApp
         txtByte2.Text = CStr(0)
         txtByte3.Text = CStr(0)
         txtByte4.Text = CStr(0)
-        If Comillo.IsOpen Then
+        If SerialPort1.IsOpen Then
             Call btnSendCommand_Click_1(sender, e)
         End If
         InitComplete = False
@@ -188,7 +188,7 @@ Partial Public Class frmWinApp
         txtByte2.Text = CStr(0)
         txtByte3.Text = CStr(0)
         txtByte4.Text = CStr(0)
-        If Comillo.IsOpen Then
+        If SerialPort1.IsOpen Then
             Call btnSendCommand_Click_1(sender, e)
         End If
         InitComplete = False

@@ -12,7 +12,7 @@ Partial Class frmWinApp
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuConnect = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmbCOMPorts = New System.Windows.Forms.ToolStripComboBox()
-        Me.Comillo = New System.IO.Ports.SerialPort(Me.components)
+        Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.lblTitle = New System.Windows.Forms.Label()
         Me.pnlSecretDoor = New System.Windows.Forms.Panel()
@@ -201,9 +201,9 @@ Partial Class frmWinApp
         Me.cmbCOMPorts.Name = "cmbCOMPorts"
         Me.cmbCOMPorts.Size = New System.Drawing.Size(121, 21)
         '
-        'Comillo
+        'SerialPort1
         '
-        Me.Comillo.ReadTimeout = 100
+        Me.SerialPort1.ReadTimeout = 100
         '
         'SplitContainer1
         '

@@ -15,8 +15,8 @@ Public Class ConnectionTests
     <Fact>
     Sub NothingIsSentBeforeLoadHasFinished()
         Using early As New frmWinApp()
-            early.Comillo.PortName = Environment.GetEnvironmentVariable("BOARD_PORT")
-            early.Comillo.Open()
+            early.SerialPort1.PortName = Environment.GetEnvironmentVariable("BOARD_PORT")
+            early.SerialPort1.Open()
             early.chkMode1.Checked = True
             early.sldPWM1.Value = 10
         End Using
@@ -31,13 +31,13 @@ Public Class ConnectionTests
         Assert.Equal("Disconnect", App.mnuConnect.Text)
 
         App.mnuConnect.PerformClick()
-        Assert.False(App.Comillo.IsOpen)
+        Assert.False(App.SerialPort1.IsOpen)
         Assert.Equal("Connect", App.mnuConnect.Text)
 
         App.tabDRV8834.SelectedTab = App.tabInternalMStep
         Connect()
         Assert.Equal({"00 01 00 00 00"}, Sent())
-        Assert.True(App.Comillo.IsOpen)
+        Assert.True(App.SerialPort1.IsOpen)
 
         App.mnuConnect.PerformClick()
         App.tabDRV8834.SelectedTab = App.tabExternalMStep
@@ -50,7 +50,7 @@ Public Class ConnectionTests
         App.cmbCOMPorts.Items.Add("/dev/ttyUSB-unplugged")
         App.cmbCOMPorts.SelectedItem = "/dev/ttyUSB-unplugged"
         Answering(AddressOf App.mnuConnect.PerformClick)
-        Assert.False(App.Comillo.IsOpen)
+        Assert.False(App.SerialPort1.IsOpen)
         Assert.Equal("Connect", App.mnuConnect.Text)
     End Sub
 
