@@ -7,7 +7,7 @@ Partial Public Class frmWinApp
     ''' Preselects COM4 when it is listed. Otherwise indexCom4 stays 0 and the first listed port is
     ''' chosen. With no port listed, none is selected.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWinApp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ComPortNames As String()
         Dim Counter As Integer
@@ -35,7 +35,7 @@ Partial Public Class frmWinApp
 
     End Sub
 
-    Private Sub ConnectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnect.Click
+    Private Sub mnuConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnect.Click
         If mnuConnect.Text = "Connect" Then
             ' With Resume Next in force, failures are found only by the Err.Number checks below,
             ' not by exceptions.
@@ -157,9 +157,9 @@ noreception:
         End If
     End Sub
 
-    Public Function Int2Hex(ByVal Integrus As Integer) As String
+    Public Function Int2Hex(ByVal number As Integer) As String
         ' Uppercase hex with no padding: 10 gives "A" and 255 gives "FF".
-        Return Integrus.ToString("X")
+        Return number.ToString("X")
     End Function
 
     Private Sub cmnMoveSteps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

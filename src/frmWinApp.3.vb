@@ -141,7 +141,7 @@ Partial Public Class frmWinApp
     ''' Byte1 of command 0 picks the page's mode: 0 here, 1 for internal and 2 for external
     ''' microstepping.
     ''' </summary>
-    Private Sub tabDualHBridge_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabDualHBridge.Enter
+    Private Sub tabDualHBridge_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabDualHBridge.Enter
         chkConfig.Checked = False
         txtByte0.Text = CStr(0)
         txtByte1.Text = Int2Hex(0)
@@ -163,7 +163,7 @@ Partial Public Class frmWinApp
 #End Region
 
 #Region "Internal MicroStep Page"
-    Private Sub tabInternalMStep_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabInternalMStep.Enter
+    Private Sub tabInternalMStep_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabInternalMStep.Enter
         chkConfig.Checked = True
         txtByte0.Text = CStr(0)
         txtByte1.Text = Int2Hex(1)
@@ -181,7 +181,7 @@ Partial Public Class frmWinApp
 #End Region
 
 #Region "External MicroStep Page"
-    Private Sub tabExternalMStep_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabExternalMStep.Enter
+    Private Sub tabExternalMStep_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabExternalMStep.Enter
         chkConfig.Checked = False
         txtByte0.Text = CStr(0)
         txtByte1.Text = Int2Hex(2)
