@@ -56,7 +56,7 @@ Partial Public Class frmWinApp
 
                 SerialPort1.Open()
 
-                txtByte0.Text = 0
+                txtByte0.Text = DEVICE_CONFIG
 
                 ' Byte 1 of the first command follows the selected tab: 1 for internal, 2 for
                 ' external, 0 for neither.

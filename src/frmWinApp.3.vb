@@ -11,7 +11,7 @@ Partial Public Class frmWinApp
     ''' Also runs on ValueChanged, so setting the slider from code sends the command too.
     ''' </summary>
     Private Sub sldPWM1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles sldPWM1.Scroll, sldPWM1.ValueChanged
-        txtByte0.Text = Int2Hex(4)
+        txtByte0.Text = Int2Hex(ENABLE_PWM)
         txtByte1.Text = Int2Hex(1)
         txtByte2.Text = Int2Hex(sldPWM1.Value)
         txtByte3.Text = CStr(0)
@@ -23,7 +23,7 @@ Partial Public Class frmWinApp
     End Sub
 
     Private Sub sldPWM2_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles sldPWM2.Scroll, sldPWM2.ValueChanged
-        txtByte0.Text = Int2Hex(4)
+        txtByte0.Text = Int2Hex(ENABLE_PWM)
         txtByte1.Text = Int2Hex(2)
         txtByte2.Text = Int2Hex(sldPWM2.Value)
         txtByte3.Text = CStr(0)
@@ -33,7 +33,7 @@ Partial Public Class frmWinApp
     End Sub
 
     Private Sub sldPWM3_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles sldPWM3.Scroll, sldPWM3.ValueChanged
-        txtByte0.Text = Int2Hex(4)
+        txtByte0.Text = Int2Hex(ENABLE_PWM)
         txtByte1.Text = Int2Hex(3)
         txtByte2.Text = Int2Hex(sldPWM3.Value)
         txtByte3.Text = CStr(0)
@@ -43,7 +43,7 @@ Partial Public Class frmWinApp
     End Sub
 
     Private Sub sldPWM4_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles sldPWM4.Scroll, sldPWM4.ValueChanged
-        txtByte0.Text = Int2Hex(4)
+        txtByte0.Text = Int2Hex(ENABLE_PWM)
         txtByte1.Text = Int2Hex(4)
         txtByte2.Text = Int2Hex(sldPWM4.Value)
         txtByte3.Text = CStr(0)
@@ -53,7 +53,7 @@ Partial Public Class frmWinApp
     End Sub
 
     Private Sub chkMode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkMode1.CheckedChanged, chkDecayA.CheckedChanged, chknSLEEP.CheckedChanged, chkDecayB.CheckedChanged
-        txtByte0.Text = Int2Hex(1)
+        txtByte0.Text = Int2Hex(WRITE_GPIO)
         ' A checked box is True, which is -1 in VB, so each negated term adds its weight or 0.
         ' Example: Mode1 and nSLEEP checked give 16 + 2 = 18.
         txtByte1.Text = Int2Hex(-chkMode1.Checked * 16 - chkDecayB.Checked * 8 _
@@ -109,7 +109,7 @@ Partial Public Class frmWinApp
     ''' Only Scroll is handled, so setting Value from code sends nothing.
     ''' </summary>
     Private Sub trckVREFA_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trckVREFA.Scroll
-        txtByte0.Text = CStr(2)
+        txtByte0.Text = CStr(DAC0_UPDATE)
         txtByte1.Text = Int2Hex(1)
         txtByte2.Text = Int2Hex(64)
         ' The 16-bit value is split high byte first. The masked high part is a multiple of 256, so
@@ -127,7 +127,7 @@ Partial Public Class frmWinApp
 
     Private Sub trckVREFB_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trckVREFB.Scroll
         ' Command 3 here, against 2 for VREFA; the other bytes match.
-        txtByte0.Text = CStr(3)
+        txtByte0.Text = CStr(DAC1_UPDATE)
         txtByte1.Text = Int2Hex(1)
         txtByte2.Text = Int2Hex(64)
         txtByte3.Text = Int2Hex((trckVREFB.Value And &HFF00) / 256)
@@ -143,7 +143,7 @@ Partial Public Class frmWinApp
     ''' </summary>
     Private Sub tabDualHBridge_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabDualHBridge.Enter
         chkConfig.Checked = False
-        txtByte0.Text = CStr(0)
+        txtByte0.Text = CStr(DEVICE_CONFIG)
         txtByte1.Text = Int2Hex(0)
         txtByte2.Text = CStr(0)
         txtByte3.Text = CStr(0)
@@ -165,7 +165,7 @@ Partial Public Class frmWinApp
 #Region "Internal MicroStep Page"
     Private Sub tabInternalMStep_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabInternalMStep.Enter
         chkConfig.Checked = True
-        txtByte0.Text = CStr(0)
+        txtByte0.Text = CStr(DEVICE_CONFIG)
         txtByte1.Text = Int2Hex(1)
         txtByte2.Text = CStr(0)
         txtByte3.Text = CStr(0)
@@ -183,7 +183,7 @@ Partial Public Class frmWinApp
 #Region "External MicroStep Page"
     Private Sub tabExternalMStep_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabExternalMStep.Enter
         chkConfig.Checked = False
-        txtByte0.Text = CStr(0)
+        txtByte0.Text = CStr(DEVICE_CONFIG)
         txtByte1.Text = Int2Hex(2)
         txtByte2.Text = CStr(0)
         txtByte3.Text = CStr(0)
@@ -229,7 +229,7 @@ Partial Public Class frmWinApp
         ' The button caption is the only stepping state. The exact text "Start Steps" means
         ' stopped, so changing that caption in the designer breaks the toggle.
         If btnStartSteps.Text = "Start Steps" Then
-            txtByte0.Text = (16).ToString("X")
+            txtByte0.Text = STEPPER_START.ToString("X")
             btnStartSteps.Text = "Stepping (Pause Steps)"
             btnUpdateSpeed.Enabled = True
         Else
@@ -383,7 +383,7 @@ Partial Public Class frmWinApp
     ''' Sends the same command bytes as trckVREFA_Scroll, using this slider's value.
     ''' </summary>
     Private Sub trkVREFA2_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles trkVREFA2.Scroll
-        txtByte0.Text = CStr(2)
+        txtByte0.Text = CStr(DAC0_UPDATE)
         txtByte1.Text = Int2Hex(1)
         txtByte2.Text = Int2Hex(64)
         txtByte3.Text = Int2Hex((trkVREFA2.Value And &HFF00) / 256)
