@@ -109,11 +109,11 @@ Partial Public Class frmWinApp
         ' Each box is read as hex, so "1A" gives 26. Text that is empty, not hex or above FF goes
         ' to badbyte.
         On Error GoTo badbyte
-        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text.ToString(), 16))
-        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text.ToString(), 16))
-        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text.ToString(), 16))
-        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text.ToString(), 16))
-        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text.ToString(), 16))
+        newMsg(0) = Convert.ToByte(Convert.ToInt32(txtByte0.Text, 16))
+        newMsg(1) = Convert.ToByte(Convert.ToInt32(txtByte1.Text, 16))
+        newMsg(2) = Convert.ToByte(Convert.ToInt32(txtByte2.Text, 16))
+        newMsg(3) = Convert.ToByte(Convert.ToInt32(txtByte3.Text, 16))
+        newMsg(4) = Convert.ToByte(Convert.ToInt32(txtByte4.Text, 16))
 
         ' Two handlers tell a failed write (no open port) apart from a failed read (no
         ' acknowledgement).

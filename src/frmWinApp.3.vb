@@ -310,9 +310,9 @@ Partial Public Class frmWinApp
 
         txtByte0.Text = MS_CONFIG_MSTEPS.ToString("X")
         ' -Checked turns the direction box into 1 or 0.
-        txtByte1.Text = Int2Hex((-chkDIR2.Checked))
+        txtByte1.Text = Int2Hex(-chkDIR2.Checked)
         ' SelectedIndex is -1 when nothing is selected.
-        txtByte2.Text = Int2Hex((cmbResolution2.SelectedIndex))
+        txtByte2.Text = Int2Hex(cmbResolution2.SelectedIndex)
         txtByte3.Text = CStr(0)
         txtByte4.Text = CStr(0)
         Call btnSendCommand_Click_1(sender, e)
@@ -373,7 +373,7 @@ Partial Public Class frmWinApp
         ' GPIO bits are DECAYA2 64, NSLEEP2 32, DIR 16 and NENABLE 2. Byte2 carries the resolution
         ' index.
         txtByte1.Text = Int2Hex(-chkDECAYA2.Checked * 64 - chkNSLEEP2.Checked * 32 - chkDIR.Checked * 16 - chkNENABLE.Checked * 2)
-        txtByte2.Text = Int2Hex((cmbResolution.SelectedIndex))
+        txtByte2.Text = Int2Hex(cmbResolution.SelectedIndex)
         txtByte3.Text = CStr(0)
         txtByte4.Text = CStr(0)
         Call btnSendCommand_Click_1(sender, e)
@@ -415,8 +415,8 @@ Partial Public Class frmWinApp
 
     Private Sub chkDIR2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkDIR2.CheckedChanged, cmbResolution2.SelectedIndexChanged
         txtByte0.Text = MS_CONFIG_MSTEPS.ToString("X")
-        txtByte1.Text = Int2Hex((-chkDIR2.Checked))
-        txtByte2.Text = Int2Hex((cmbResolution2.SelectedIndex))
+        txtByte1.Text = Int2Hex(-chkDIR2.Checked)
+        txtByte2.Text = Int2Hex(cmbResolution2.SelectedIndex)
         txtByte3.Text = CStr(0)
         txtByte4.Text = CStr(0)
         Call btnSendCommand_Click_1(sender, e)
