@@ -37,8 +37,8 @@ Partial Public Class frmWinApp
 
     Private Sub mnuConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuConnect.Click
         If mnuConnect.Text = "Connect" Then
-            ' With Resume Next in force, failures are found only by the Err.Number checks below,
-            ' not by exceptions.
+            ' With Resume Next in force, failures are found only by the checks below (Err.Number,
+            ' then IsOpen), not by exceptions.
             On Error Resume Next
             With SerialPort1
                 .DataBits = 8
